@@ -11,6 +11,7 @@ Imports System.Runtime.InteropServices
 Public Interface IHTMLElementCollection
 	Inherits IEnumerable
 	' Methods
+	Sub _VtblGap1_3()
 	<DispId(-4)> _
 	Shadows Function GetEnumerator() As <MarshalAs(UnmanagedType.CustomMarshaler, MarshalType:="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.3300.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")> IEnumerator
 	''' <summary>

@@ -49,6 +49,8 @@ Public Class ElementCollection
 	Public Sub New(ByVal ParamArray elements() As PageElement)
 		Me.elements = elements
 	End Sub
+	Sub VtblGap() Implements IHTMLElementCollection._VtblGap1_3
+	End Sub
 
 	Public Function GetEnumerator() As IEnumerator Implements IHTMLElementCollection.GetEnumerator, IEnumerable.GetEnumerator
 		Return elements.GetEnumerator()
